@@ -1,0 +1,45 @@
+<Assembly: CollectionBehavior(MaxParallelThreads:=1)>
+
+''' <summary>
+''' Starts the main window as the program does, on the one test thread that My.Forms keeps its
+''' default instances on, with the settings back at their defaults.
+''' </summary>
+<Collection("Forms")>
+Public MustInherit Class FormTest
+    Implements IDisposable
+
+    Protected Main As Form1
+
+    Protected Sub New()
+        My.Settings.Reset()
+        Start()
+    End Sub
+
+    Protected Sub Start()
+        My.MyProject.Forms.Form1 = Nothing
+        Main = My.MyProject.Forms.Form1
+        Main.Show()
+    End Sub
+
+    ''' <summary>Opens a dialog from the menu and runs body inside it, while it is shown.</summary>
+    Protected Sub WithDialog(ByVal item As ToolStripMenuItem, ByVal dialog As Form, ByVal body As Action)
+        Dim failure As Exception = Nothing
+        Main.BeginInvoke(Sub()
+                             Try
+                                 body()
+                             Catch ex As Exception
+                                 failure = ex
+                                 dialog.Close()
+                             End Try
+                         End Sub)
+        item.PerformClick()
+        If failure IsNot Nothing Then Throw failure
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        My.MyProject.Forms.Form1 = Nothing
+        My.MyProject.Forms.Form4 = Nothing
+        My.MyProject.Forms.Form5 = Nothing
+    End Sub
+
+End Class

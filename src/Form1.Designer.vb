@@ -29,9 +29,12 @@ Partial Class Form1
         Me.ToolToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ColorVariationToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.OptionToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.TextBox1 = New System.Windows.Forms.TextBox
         Me.Label5 = New System.Windows.Forms.Label
         Me.TextBox4 = New System.Windows.Forms.TextBox
         Me.Button4 = New System.Windows.Forms.Button
+        Me.Button1 = New System.Windows.Forms.Button
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
@@ -77,6 +80,23 @@ Partial Class Form1
         Me.OptionToolStripMenuItem.Size = New System.Drawing.Size(220, 22)
         Me.OptionToolStripMenuItem.Text = "オプション(&O)..."
         '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Location = New System.Drawing.Point(12, 37)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(107, 12)
+        Me.Label1.TabIndex = 1
+        Me.Label1.Text = "グローバルIPアドレス"
+        '
+        'TextBox1
+        '
+        Me.TextBox1.Location = New System.Drawing.Point(125, 34)
+        Me.TextBox1.Name = "TextBox1"
+        Me.TextBox1.ReadOnly = True
+        Me.TextBox1.Size = New System.Drawing.Size(160, 19)
+        Me.TextBox1.TabIndex = 2
+        '
         'Label5
         '
         Me.Label5.AutoSize = True
@@ -103,14 +123,26 @@ Partial Class Form1
         Me.Button4.Text = "コピー"
         Me.Button4.UseVisualStyleBackColor = True
         '
+        'Button1
+        '
+        Me.Button1.Location = New System.Drawing.Point(262, 100)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(90, 23)
+        Me.Button1.TabIndex = 7
+        Me.Button1.Text = "IPチェック"
+        Me.Button1.UseVisualStyleBackColor = True
+        '
         'Form1
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(364, 135)
+        Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.Button4)
         Me.Controls.Add(Me.TextBox4)
         Me.Controls.Add(Me.Label5)
+        Me.Controls.Add(Me.TextBox1)
+        Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.MenuStrip1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MainMenuStrip = Me.MenuStrip1
@@ -129,8 +161,11 @@ Partial Class Form1
     Friend WithEvents ToolToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ColorVariationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OptionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
     Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
 End Class

@@ -2,16 +2,21 @@
 
 ''' <summary>
 ''' Starts the main window as the program does, on the one test thread that My.Forms keeps its
-''' default instances on, with the settings back at their defaults.
+''' default instances on, with the settings back at their defaults and the IP check pointed at
+''' the stand-in service (stubs/CheckIP) on this machine.
 ''' </summary>
 <Collection("Forms")>
 Public MustInherit Class FormTest
     Implements IDisposable
 
+    Protected Const ServiceAddress As String = "http://127.0.0.1:48080/"
+    Private Shared ReadOnly Service As Net.HttpListener = CheckIP.Service.Start(48080)
+
     Protected Main As Form1
 
     Protected Sub New()
         My.Settings.Reset()
+        My.Settings("IPCheckServer") = ServiceAddress
         Start()
     End Sub
 
@@ -34,6 +39,14 @@ Public MustInherit Class FormTest
                          End Sub)
         item.PerformClick()
         If failure IsNot Nothing Then Throw failure
+    End Sub
+
+    ''' <summary>Runs the window's messages until done holds, for five seconds at most.</summary>
+    Protected Sub Pump(ByVal done As Func(Of Boolean))
+        Dim Until = Now.AddSeconds(5)
+        While Not done() AndAlso Now < Until
+            Application.DoEvents()
+        End While
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -207,6 +207,15 @@ Namespace My
             End Set
         End Property
         
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://checkip.dyndns.org/")>  _
+        Public ReadOnly Property IPCheckServer() As String
+            Get
+                Return CType(Me("IPCheckServer"),String)
+            End Get
+        End Property
+        
     End Class
 End Namespace
 

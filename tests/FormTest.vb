@@ -23,7 +23,9 @@ Public MustInherit Class FormTest
     Protected Sub Start()
         My.MyProject.Forms.Form1 = Nothing
         Main = My.MyProject.Forms.Form1
+        ' Application.Run under Mono activates the main form once it is shown.
         Main.Show()
+        Main.Activate()
     End Sub
 
     ''' <summary>Opens a dialog from the menu and runs body inside it, while it is shown.</summary>

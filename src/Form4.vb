@@ -5,7 +5,7 @@ Public Class Form4
         ' This places the dialog 20 pixels down and right of Form1.
         Me.Top = Form1.Top + 20
         Me.Left = Form1.Left + 20
-        Me.Label1.Text = My.Application.Info.AssemblyName.ToString & " のウインドウ色調を設定します。"
+        Me.Label1.Text = My.Application.Info.AssemblyName & " のウインドウ色調を設定します。"
 
         'カラーバリエーションの読み込み
         Select Case ColorVariation
@@ -200,9 +200,9 @@ Public Class Form4
                 B1(0) = SystemColors.Window.B
         End Select
         '明色とコントラストの変更
-        R1(1) = CShort(R1(8) + (R1(0) - R1(8)) * (7 / 8))
         ' Indexes 1 to 7 step linearly from index 0 towards index 8 in eighths. For code 1, the
         ' green value at index 1 is 64 + (255 - 64) * 7/8 = 231.125, which becomes 231.
+        R1(1) = CShort(R1(8) + (R1(0) - R1(8)) * (7 / 8))
         G1(1) = CShort(G1(8) + (G1(0) - G1(8)) * (7 / 8))
         B1(1) = CShort(B1(8) + (B1(0) - B1(8)) * (7 / 8))
         R1(2) = CShort(R1(8) + (R1(0) - R1(8)) * (6 / 8))
@@ -231,9 +231,9 @@ Public Class Form4
     End Sub
 
     Private Sub ColorChange_main(ByVal R As Integer, ByVal G As Integer, ByVal B As Integer)
-        ' CByte throws outside 0 to 255. Every caller passes either SystemColors components or
-        ' literals up to &HF5.
-        Dim MColor = Color.FromArgb(CByte(R), CByte(G), CByte(B))
+        ' Color.FromArgb throws outside 0 to 255. Every caller passes either SystemColors components
+        ' or literals up to &HF5.
+        Dim MColor = Color.FromArgb(R, G, B)
         ' This colours the default instances of Form1, Form2 and Form3 along with this dialog.
         Form1.BackColor = MColor
         Form2.BackColor = MColor
